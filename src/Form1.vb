@@ -17,8 +17,8 @@ Public Class Form1
   ''' Parsed page values are kept as strings. An empty string means "not read yet", and each one is
   ''' parsed only while it is empty.
   ''' </summary>
-  Dim hash As String = ""
-  Dim id As String = ""
+  Friend hash As String = ""
+  Friend id As String = ""
   Dim friends As String = ""
   Dim grupp As String = ""
   Dim friends_online As String = ""

@@ -1,0 +1,3 @@
+Public Class Form13
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Form9
+
+End Class

@@ -1,0 +1,21 @@
+Namespace My
+
+  'Параметры платформы приложения Visual Basic: главная форма - экземпляр Form1 по умолчанию.
+  Partial Friend Class MyApplication
+
+    <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+    Public Sub New()
+      MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+      Me.IsSingleInstance = False
+      Me.EnableVisualStyles = True
+      Me.SaveMySettingsOnExit = False
+      Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+    Protected Overrides Sub OnCreateMainForm()
+      Me.MainForm = Global.WindowsApplication1.Form1
+    End Sub
+  End Class
+
+End Namespace
