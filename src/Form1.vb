@@ -229,6 +229,7 @@ Public Class Form1
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=Дома&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub ВвестиСвойToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ВвестиСвойToolStripMenuItem.Click
@@ -238,36 +239,42 @@ Public Class Form1
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=В университете&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub ОтошелToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ОтошелToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На работе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub НеБеспокоитьToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НеБеспокоитьToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На отдыхе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub КушаюToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles КушаюToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На вечеринке&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub НаРаботеToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НаРаботеToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=За трапезой&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub УдалитьСтатусToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles УдалитьСтатусToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?clearactivity=1&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
 
@@ -325,6 +332,7 @@ Public Class Form1
 
     ' Запись в string весь код сайта!
     Dim html As String = sr.ReadToEnd()
+    sr.Close()
     Dim arr As Integer() = Parser(html)
     Dim i As Integer = 0
 
@@ -390,24 +398,28 @@ Public Class Form1
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=Дома&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub ЗанятToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ЗанятToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=В университете&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub ОтошелToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ОтошелToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На работе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub НеБеспокоитьToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НеБеспокоитьToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На отдыхе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub КушаюToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles КушаюToolStripMenuItem1.Click
@@ -416,18 +428,21 @@ Public Class Form1
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=Кушаю&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub НаРаботеToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НаРаботеToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На работе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
   Private Sub УдалитьСтатусToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles УдалитьСтатусToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?clearactivity=1&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
     Dim res As HttpWebResponse = req.GetResponse()
+    res.Close()
     WebBrowser1.Refresh()
   End Sub
 

@@ -5,6 +5,7 @@ Public Class Form18
         Dim req As Net.HttpWebRequest = Net.WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=" & TextBox1.Text & "&activityhash=" & Form1.hash)
         req.Headers.Add(Net.HttpRequestHeader.Cookie, Form1.WebBrowser1.Document.Cookie)
         Dim res As Net.HttpWebResponse = req.GetResponse()
+        res.Close()
         Form1.WebBrowser1.Refresh()
         Me.Hide()
     End Sub
