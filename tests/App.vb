@@ -86,10 +86,50 @@ Public Class App
         WaitFor(Function() Not browser.IsBusy)
     End Sub
 
+    ''' <summary>Runs the action on the UI thread without waiting for it (it may show a modal box).</summary>
+    Public Shared Sub Later(ByVal action As Action)
+        ui.BeginInvoke(action)
+    End Sub
+
+    ''' <summary>Opens the address in the browser and waits for the page.</summary>
+    Public Shared Sub Go(ByVal browser As WebBrowser, ByVal url As String)
+        OnUi(Sub() browser.Navigate(url))
+        Loaded(browser)
+    End Sub
+
+    ''' <summary>Presses the button of the message box that the UI thread shows, and gives its text.</summary>
+    Public Shared Function AnswerMessageBox(ByVal button As String) As String
+        Dim box As Form = Nothing
+        WaitFor(Function()
+                    box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible)
+                    Return box IsNot Nothing
+                End Function)
+        Dim text As String = OnUi(Function()
+                                      Dim message As String = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                      box.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                                      Return message
+                                  End Function)
+        ' Lets the box's modal loop end before the test goes on.
+        WaitFor(Function() Not Application.OpenForms.Cast(Of Form)().Contains(box))
+        Threading.Thread.Sleep(200)
+        Return text
+    End Function
+
+    ''' <summary>Raises an event of the tray icon as the desktop does (its raisers are private).</summary>
+    Public Shared Sub TrayEvent(ByVal icon As NotifyIcon, ByVal raiser As String, ByVal e As EventArgs)
+        OnUi(Sub() GetType(NotifyIcon).GetMethod(raiser, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(icon, New Object() {e}))
+    End Sub
+
+    Friend Shared ReadOnly Property Forms As WindowsApplication1.My.MyProject.MyForms
+        Get
+            Return WindowsApplication1.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>The main window, shown and loaded as at the program's start.</summary>
     Public Shared Function Main() As Form1
-        OnUi(Sub() WindowsApplication1.My.MyProject.Forms.Form1.Show())
-        Dim form As Form1 = OnUi(Function() WindowsApplication1.My.MyProject.Forms.Form1)
+        OnUi(Sub() Forms.Form1.Show())
+        Dim form As Form1 = OnUi(Function() Forms.Form1)
         WaitFor(Function() form.hash <> "")
         Loaded(form.WebBrowser1)
         Return form
