@@ -151,7 +151,7 @@ Module Site
         If url.AbsolutePath = "/new_version_vkonline/index_4.9.html" Then
             reply = New Reply("")
             reply.ContentType = "text/html; charset=windows-1251"
-            reply.Body = Encoding.GetEncoding(1251).GetBytes(Page("Обновления", "Новых версий: count=" & Settings()("new_versions")))
+            reply.Body = Encoding.GetEncoding(1251).GetBytes(Page("Обновления", "Новых версий: count=" & Settings()("new_versions")).Replace("utf-8", "windows-1251"))
         ElseIf url.AbsolutePath = "/statistic_soft/1/" Then
             visits += 1
             reply = New Reply(Page("Статистика", "Посещений: " & visits))
