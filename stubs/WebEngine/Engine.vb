@@ -18,16 +18,15 @@ Namespace Mono.WebKit
         Private owner As System.Windows.Forms.Control
         Private page As Page
 
+        Public Event LoadStarted As LoadStartedEventHandler
+        Public Event LoadCommited As LoadCommitedEventHandler
+        Public Event LoadFinished As LoadFinishedEventHandler
+        Public Event ProgressChanged As ProgressChangedEventHandler
+
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             owner = System.Windows.Forms.Control.FromHandle(handle)
             Return owner IsNot Nothing
         End Function
-
-        Public ReadOnly Property Initialized As Boolean
-            Get
-                Return owner IsNot Nothing
-            End Get
-        End Property
 
         Public ReadOnly Property Document As IDocument
             Get
@@ -187,11 +186,6 @@ Namespace Mono.WebKit
         Public Sub Home() Implements INavigation.Home
             Throw New NotSupportedException()
         End Sub
-
-        Public Event LoadCommited As LoadCommitedEventHandler
-        Public Event LoadFinished As LoadFinishedEventHandler
-        Public Event LoadStarted As LoadStartedEventHandler
-        Public Event ProgressChanged As ProgressChangedEventHandler
 
 #End Region
 
