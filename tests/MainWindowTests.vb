@@ -71,7 +71,6 @@ Public Class MainWindowTests
     Public Sub EveryStatusItemSetsItsStatusAndDeleteClearsIt()
         Dim form As Form1 = App.Main()
         App.Go(form.WebBrowser1, "http://vkontakte.ru/")
-        Dim items As New List(Of KeyValuePair(Of ToolStripItem, String))
         Dim main() As ToolStripItem = {form.НаМестеToolStripMenuItem, form.ЗанятToolStripMenuItem, form.ОтошелToolStripMenuItem, form.НеБеспокоитьToolStripMenuItem, form.КушаюToolStripMenuItem, form.НаРаботеToolStripMenuItem}
         Dim tray() As ToolStripItem = {form.НаМестеToolStripMenuItem1, form.ЗанятToolStripMenuItem1, form.ОтошелToolStripMenuItem1, form.НеБеспокоитьToolStripMenuItem1, form.КушаюToolStripMenuItem1, form.НаРаботеToolStripMenuItem1}
         Dim mainTexts() As String = {"Дома", "В университете", "На работе", "На отдыхе", "На вечеринке", "За трапезой"}
