@@ -297,6 +297,13 @@ Public Class Form1
 
   End Sub
 
+  Private Sub Form1_FormClosed(ByVal sender As Object, _
+                               ByVal e As System.Windows.Forms.FormClosedEventArgs) _
+                               Handles MyBase.FormClosed
+    ' Mono's NotifyIcon is not disposed with components; left to its finalizer, it throws at exit.
+    NotifyIcon1.Dispose()
+  End Sub
+
   Private Sub НарисоватьНаСтенеToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НарисоватьНаСтенеToolStripMenuItem.Click
     Form7.Show()
   End Sub

@@ -25,7 +25,11 @@ Namespace Mono.WebKit
 
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             owner = System.Windows.Forms.Control.FromHandle(handle)
-            Return owner IsNot Nothing
+            If owner Is Nothing Then Return False
+            ' The engine holds nothing a finalizer must free. A browser never disposed would call
+            ' Shutdown from its finalizer at exit, where Mono's remoting fails ("Method has no body").
+            GC.SuppressFinalize(owner)
+            Return True
         End Function
 
         Public ReadOnly Property Document As IDocument
