@@ -58,7 +58,10 @@ Module Site
 
     Function Answer(ByVal url As Uri, ByVal cookie As String) As Reply
         Dim query As Specialized.NameValueCollection = Web.HttpUtility.ParseQueryString(url.Query)
-        Select Case url.Host
+        Dim down As String = Nothing
+        Settings().TryGetValue("down", down)
+        ' The hosts in "down" are answered as if no way led to them.
+        Select Case If(If(down, "").Split(","c).Contains(url.Host), "", url.Host)
             Case "vkontakte.ru"
                 Return SocialSite(url, query, cookie)
             Case "evteza.ru"
