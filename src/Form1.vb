@@ -49,19 +49,22 @@ Public Class Form1
     ' main-menu status items are enabled only after it is found, because every status request
     ' carries it.
     If (hash = "") Then
-      Dim str As String = WebBrowser1.DocumentText
-      str = str.Substring(str.IndexOf("id='activityhash' value='"))
-      ' 25 is the length of the marker "id='activityhash' value='", so the string now starts at
-      ' the hash itself. The hash ends at the next single quote. If the marker is missing, IndexOf
-      ' gives -1 and Substring throws.
-      str = str.Substring(25)
-      hash = str.Substring(0, str.IndexOf("'"))
-      НаМестеToolStripMenuItem.Enabled = True
-      ЗанятToolStripMenuItem.Enabled = True
-      ОтошелToolStripMenuItem.Enabled = True
-      НеБеспокоитьToolStripMenuItem.Enabled = True
-      КушаюToolStripMenuItem.Enabled = True
-      НаРаботеToolStripMenuItem.Enabled = True
+      Try
+        Dim str As String = WebBrowser1.DocumentText
+        str = str.Substring(str.IndexOf("id='activityhash' value='"))
+        ' 25 is the length of the marker "id='activityhash' value='", so the string now starts at
+        ' the hash itself. The hash ends at the next single quote. If the marker is missing (the
+        ' login page, another site), IndexOf gives -1, Substring throws, and the hash stays empty.
+        str = str.Substring(25)
+        hash = str.Substring(0, str.IndexOf("'"))
+        НаМестеToolStripMenuItem.Enabled = True
+        ЗанятToolStripMenuItem.Enabled = True
+        ОтошелToolStripMenuItem.Enabled = True
+        НеБеспокоитьToolStripMenuItem.Enabled = True
+        КушаюToolStripMenuItem.Enabled = True
+        НаРаботеToolStripMenuItem.Enabled = True
+      Catch ex As ArgumentOutOfRangeException
+      End Try
     End If
 
     ' Label2 and Label3 are the waiting labels shown by the AntiBoss handlers. They and the
@@ -75,52 +78,68 @@ Public Class Form1
 
     If (id = "") Then
 
-      Dim str2 As String = WebBrowser1.DocumentText
-      ' The marker "<li id='myprofile'><a href='" is 28 characters long. Skipping 31 also drops
-      ' the first three characters of the link, and the ID is the text up to the following "?".
-      str2 = str2.Substring(str2.IndexOf("<li id='myprofile'><a href='"))
-      str2 = str2.Substring(31)
-      id = str2.Substring(0, str2.IndexOf("?"))
+      Try
+        Dim str2 As String = WebBrowser1.DocumentText
+        ' The marker "<li id='myprofile'><a href='" is 28 characters long. Skipping 31 also drops
+        ' the first three characters of the link, and the ID is the text up to the following "?".
+        str2 = str2.Substring(str2.IndexOf("<li id='myprofile'><a href='"))
+        str2 = str2.Substring(31)
+        id = str2.Substring(0, str2.IndexOf("?"))
+      Catch ex As ArgumentOutOfRangeException
+      End Try
 
     End If
 
 
     If (friends = "") Then
 
-      Dim str3 As String = WebBrowser1.DocumentText
-      str3 = str3.Substring(str3.IndexOf(Me.TextBox1.Text))
-      ' These offsets (200 here, 220, 192 and 199 below) are fixed character distances from the
-      ' start of the marker typed into the matching TextBox. Each count is the text from there up
-      ' to ")</span>", or up to a space for the wall count. Any change in page layout shifts them,
-      ' and a missing terminator or a page shorter than the offset throws.
-      str3 = str3.Substring(200)
-      friends = str3.Substring(0, str3.IndexOf(")</span>"))
+      Try
+        Dim str3 As String = WebBrowser1.DocumentText
+        str3 = str3.Substring(str3.IndexOf(Me.TextBox1.Text))
+        ' These offsets (200 here, 220, 192 and 199 below) are fixed character distances from the
+        ' start of the marker typed into the matching TextBox. Each count is the text from there up
+        ' to ")</span>", or up to a space for the wall count. Any change in page layout shifts them.
+        ' A missing marker or terminator, or a page shorter than the offset, throws, and the count
+        ' stays empty until a page has it.
+        str3 = str3.Substring(200)
+        friends = str3.Substring(0, str3.IndexOf(")</span>"))
+      Catch ex As ArgumentOutOfRangeException
+      End Try
 
     End If
 
     If (friends_online = "") Then
-      Dim str7 As String = WebBrowser1.DocumentText
-      str7 = str7.Substring(str7.IndexOf(Me.TextBox2.Text))
-      str7 = str7.Substring(220)
-      friends_online = str7.Substring(0, str7.IndexOf(")</span>"))
+      Try
+        Dim str7 As String = WebBrowser1.DocumentText
+        str7 = str7.Substring(str7.IndexOf(Me.TextBox2.Text))
+        str7 = str7.Substring(220)
+        friends_online = str7.Substring(0, str7.IndexOf(")</span>"))
+      Catch ex As ArgumentOutOfRangeException
+      End Try
     End If
 
     If (grupp = "") Then
 
-      Dim str4 As String = WebBrowser1.DocumentText
-      str4 = str4.Substring(str4.IndexOf(Me.TextBox3.Text))
-      str4 = str4.Substring(192)
-      grupp = str4.Substring(0, str4.IndexOf(")</span>"))
+      Try
+        Dim str4 As String = WebBrowser1.DocumentText
+        str4 = str4.Substring(str4.IndexOf(Me.TextBox3.Text))
+        str4 = str4.Substring(192)
+        grupp = str4.Substring(0, str4.IndexOf(")</span>"))
+      Catch ex As ArgumentOutOfRangeException
+      End Try
 
     End If
 
 
     If (board = "") Then
 
-      Dim str5 As String = WebBrowser1.DocumentText
-      str5 = str5.Substring(str5.IndexOf(Me.TextBox7.Text))
-      str5 = str5.Substring(199)
-      board = str5.Substring(0, str5.IndexOf(" "))
+      Try
+        Dim str5 As String = WebBrowser1.DocumentText
+        str5 = str5.Substring(str5.IndexOf(Me.TextBox7.Text))
+        str5 = str5.Substring(199)
+        board = str5.Substring(0, str5.IndexOf(" "))
+      Catch ex As ArgumentOutOfRangeException
+      End Try
 
     End If
 
@@ -225,11 +244,15 @@ Public Class Form1
   Private Sub НаМестеToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НаМестеToolStripMenuItem.Click
     ' The browser's cookie is copied onto the request so it runs in the logged-in session. The
     ' reply is not read; the browser refresh afterwards shows the new status. With an empty hash
-    ' the request is still sent, carrying an empty activityhash.
+    ' the request is still sent, carrying an empty activityhash. Without a network, or on an error
+    ' reply, the status stays as it was.
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=Дома&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub ВвестиСвойToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ВвестиСвойToolStripMenuItem.Click
@@ -238,43 +261,61 @@ Public Class Form1
   Private Sub ЗанятToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ЗанятToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=В университете&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub ОтошелToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ОтошелToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На работе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub НеБеспокоитьToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НеБеспокоитьToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На отдыхе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub КушаюToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles КушаюToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На вечеринке&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub НаРаботеToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НаРаботеToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=За трапезой&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub УдалитьСтатусToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles УдалитьСтатусToolStripMenuItem.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?clearactivity=1&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
 
@@ -327,11 +368,16 @@ Public Class Form1
 
     ' ПРАВИЛО ДЛЯ ПАРСЕРА!!! Проверка на обновления Start
     Panel1.Hide()
-    ' This is a synchronous request made inside Load. The form waits for the reply, and a network
-    ' or HTTP error throws out of Load before the loop runs.
+    ' This is a synchronous request made inside Load. The form waits for the reply; without a
+    ' network, or on an HTTP error, there is no update notice.
     Dim request As HttpWebRequest = CType(WebRequest.Create _
     ("http://evteza.ru/new_version_vkonline/index_4.9.html"), HttpWebRequest)
-    Dim response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
+    Dim response As HttpWebResponse
+    Try
+      response = CType(request.GetResponse, HttpWebResponse)
+    Catch ex As WebException
+      Return
+    End Try
     ' The reply is decoded as code page 1251, the Windows Cyrillic encoding.
     Dim sr As StreamReader = New StreamReader _
         (response.GetResponseStream, _
@@ -404,29 +450,41 @@ Public Class Form1
   Private Sub НаМестеToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НаМестеToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=Дома&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub ЗанятToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ЗанятToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=В университете&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub ОтошелToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ОтошелToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На работе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub НеБеспокоитьToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НеБеспокоитьToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На отдыхе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub КушаюToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles КушаюToolStripMenuItem1.Click
@@ -434,22 +492,31 @@ Public Class Form1
     ' handler has to be changed on its own.
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=Кушаю&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub НаРаботеToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles НаРаботеToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?setactivity=На работе&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
   Private Sub УдалитьСтатусToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles УдалитьСтатусToolStripMenuItem1.Click
     Dim req As HttpWebRequest = WebRequest.Create("http://vkontakte.ru/profile.php?clearactivity=1&activityhash=" & hash)
     req.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
-    Dim res As HttpWebResponse = req.GetResponse()
-    res.Close()
+    Try
+      Dim res As HttpWebResponse = req.GetResponse()
+      res.Close()
+    Catch ex As WebException
+    End Try
     WebBrowser1.Refresh()
   End Sub
 
@@ -675,7 +742,8 @@ Public Class Form1
   Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
     ' Maximum is set before Value because a Value above Maximum makes ProgressBar throw.
     Me.ProgressBar1.Maximum = CType(e.MaximumProgress, Integer)
-    Me.ProgressBar1.Value = CType(e.CurrentProgress, Integer)
+    ' A current progress of -1 means the download is complete.
+    Me.ProgressBar1.Value = CType(If(e.CurrentProgress < 0, e.MaximumProgress, e.CurrentProgress), Integer)
   End Sub
 
   Private Sub WebBrowser1_Navigated(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated

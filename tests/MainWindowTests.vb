@@ -37,6 +37,13 @@ Public Class MainWindowTests
                 Assert.NotEqual("Вышла новая версия программы!!!", title)
             End If
         Next
+        ' Without a way to the update page the window opens all the same, with no notice.
+        App.Settings(New Dictionary(Of String, String) From {{"new_versions", "2"}, {"down", "evteza.ru"}})
+        App.OnUi(Sub() App.Forms.Form1 = Nothing)
+        Dim errors As Integer = App.Errors.Count
+        Dim unreached As Form1 = App.Main()
+        Assert.Equal(errors, App.Errors.Count)
+        Assert.NotEqual("Вышла новая версия программы!!!", App.OnUi(Function() unreached.NotifyIcon1.BalloonTipTitle))
         App.Settings(New Dictionary(Of String, String))
     End Sub
 
@@ -55,6 +62,15 @@ Public Class MainWindowTests
         Assert.Equal({"Друзья: 1204", "Друзья он-лайн: 17", "Группы: 3", "Записей на стене: 9"},
                      App.OnUi(Function() {form.Label1.Text, form.Label4.Text, form.Label5.Text, form.Label9.Text}))
         App.Settings(New Dictionary(Of String, String))
+        ' A page without the site's markers, as the first page before the hash is read: nothing is read
+        ' from it, and the next page of the site reads everything again.
+        App.OnUi(Sub() form.hash = "")
+        App.Go(form.WebBrowser1, "http://odnoklassniki.ru/")
+        Assert.Equal({"", "Друзья: ", "Друзья он-лайн: ", "Группы: ", "Записей на стене: "},
+                     App.OnUi(Function() {form.hash, form.Label1.Text, form.Label4.Text, form.Label5.Text, form.Label9.Text}))
+        App.Go(form.WebBrowser1, "http://vkontakte.ru/")
+        Assert.Equal({"Друзья: 31", "Записей на стене: 112"}, App.OnUi(Function() {form.Label1.Text, form.Label9.Text}))
+        Assert.NotEqual("", App.OnUi(Function() form.hash))
     End Sub
 
     <Fact>
@@ -94,6 +110,13 @@ Public Class MainWindowTests
         App.Loaded(form.WebBrowser1)
         App.OnUi(Sub() form.hash = hash)
         Assert.Contains("<div id='activity'></div>", Html(form))
+        ' With the site out of reach the status stays as it was, and so does the window.
+        App.Settings(New Dictionary(Of String, String) From {{"down", "vkontakte.ru"}})
+        Click(form.ЗанятToolStripMenuItem)
+        App.Loaded(form.WebBrowser1)
+        App.Settings(New Dictionary(Of String, String))
+        App.Go(form.WebBrowser1, "http://vkontakte.ru/")
+        Assert.Contains("<div id='activity'></div>", Html(form))
     End Sub
 
     <Fact>
@@ -108,6 +131,13 @@ Public Class MainWindowTests
         App.Loaded(form.WebBrowser1)
         Assert.Contains("<div id='activity'>Пишу тесты</div>", Html(form))
         Assert.False(App.OnUi(Function() App.Forms.Form18.Visible))
+        ' With the site out of reach the status stays as it was.
+        App.Settings(New Dictionary(Of String, String) From {{"down", "vkontakte.ru"}})
+        Click(form.ВвестиСвойToolStripMenuItem)
+        App.OnUi(Sub() App.Forms.Form18.Button1.PerformClick())
+        App.Settings(New Dictionary(Of String, String))
+        App.Go(form.WebBrowser1, "http://vkontakte.ru/")
+        Assert.Contains("<div id='activity'>Пишу тесты</div>", Html(form))
     End Sub
 
     <Fact>
@@ -119,6 +149,9 @@ Public Class MainWindowTests
         App.Go(form.WebBrowser1, "http://vkontakte.ru/mail.php")
         Assert.True(barWhileLoading)
         Assert.False(App.OnUi(Function() form.ProgressBar1.Visible))
+        ' A browser reports -1 as the progress of a finished download.
+        App.OnUi(Sub() GetType(WebBrowser).GetMethod("OnProgressChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.WebBrowser1, New Object() {New WebBrowserProgressChangedEventArgs(-1, 100)}))
+        Assert.Equal(100, App.OnUi(Function() form.ProgressBar1.Value))
         Click(form.BackToolStripMenuItem)
         App.Loaded(form.WebBrowser1)
         Assert.Equal("http://vkontakte.ru/friend.php", App.OnUi(Function() form.WebBrowser1.Url.ToString()))
