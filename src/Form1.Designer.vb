@@ -103,7 +103,7 @@ Partial Class Form1
     Me.ВключитьToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
     Me.ОтключитьToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
     Me.ОбновлятьСтраницуКаждыеToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-    Me.ThreeSec = New System.Windows.Forms.ToolStripMenuItem
+    Me.ThirtySec = New System.Windows.Forms.ToolStripMenuItem
     Me.OneMinuta = New System.Windows.Forms.ToolStripMenuItem
     Me.ThreeMinut = New System.Windows.Forms.ToolStripMenuItem
     Me.FiveMinut = New System.Windows.Forms.ToolStripMenuItem
@@ -574,14 +574,14 @@ Partial Class Form1
     '
     'ОбновлятьСтраницуКаждыеToolStripMenuItem
     '
-    Me.ОбновлятьСтраницуКаждыеToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThreeSec, Me.OneMinuta, Me.ThreeMinut, Me.FiveMinut, Me.TenMinuta, Me.ToolStripMenuItem5, Me.RefreshOff})
+    Me.ОбновлятьСтраницуКаждыеToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThirtySec, Me.OneMinuta, Me.ThreeMinut, Me.FiveMinut, Me.TenMinuta, Me.ToolStripMenuItem5, Me.RefreshOff})
     Me.ОбновлятьСтраницуКаждыеToolStripMenuItem.Name = "ОбновлятьСтраницуКаждыеToolStripMenuItem"
     resources.ApplyResources(Me.ОбновлятьСтраницуКаждыеToolStripMenuItem, "ОбновлятьСтраницуКаждыеToolStripMenuItem")
     '
-    'ThreeSec
+    'ThirtySec
     '
-    Me.ThreeSec.Name = "ThreeSec"
-    resources.ApplyResources(Me.ThreeSec, "ThreeSec")
+    Me.ThirtySec.Name = "ThirtySec"
+    resources.ApplyResources(Me.ThirtySec, "ThirtySec")
     '
     'OneMinuta
     '
@@ -880,7 +880,7 @@ Partial Class Form1
   Friend WithEvents ВключитьToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents ОтключитьToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents ОбновлятьСтраницуКаждыеToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents ThreeSec As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ThirtySec As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents OneMinuta As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents ThreeMinut As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents FiveMinut As System.Windows.Forms.ToolStripMenuItem

@@ -612,12 +612,12 @@ Public Class Form1
   ''' Intervals are in milliseconds, so 30000 is 30 seconds. Each refresh handler must rewrite the
   ''' text of all five interval items plus RefreshOff, or two items will show a mark at once.
   ''' </summary>
-  Private Sub СекToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThreeSec.Click
+  Private Sub ThirtySec_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThirtySec.Click
     Me.Timer1.Enabled = True
     Timer1.Interval = 30000
     RefreshOff.Text = "Отключить"
     OneMinuta.Text = "1 мин"
-    ThreeSec.Text = "30 сек √"
+    ThirtySec.Text = "30 сек √"
     ThreeMinut.Text = "3 мин"
     FiveMinut.Text = "5 мин"
     TenMinuta.Text = "10 мин"
@@ -627,34 +627,34 @@ Public Class Form1
     Me.WebBrowser1.Refresh()
   End Sub
 
-  Private Sub ToolStripMenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OneMinuta.Click
+  Private Sub OneMinuta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OneMinuta.Click
     Me.Timer1.Enabled = True
     Timer1.Interval = 60000
     RefreshOff.Text = "Отключить"
     OneMinuta.Text = "1 мин √"
-    ThreeSec.Text = "30 сек"
+    ThirtySec.Text = "30 сек"
     ThreeMinut.Text = "3 мин"
     FiveMinut.Text = "5 мин"
     TenMinuta.Text = "10 мин"
   End Sub
 
-  Private Sub МинToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThreeMinut.Click
+  Private Sub ThreeMinut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThreeMinut.Click
     Me.Timer1.Enabled = True
     Timer1.Interval = 180000
     RefreshOff.Text = "Отключить"
     OneMinuta.Text = "1 мин"
-    ThreeSec.Text = "30 сек"
+    ThirtySec.Text = "30 сек"
     ThreeMinut.Text = "3 мин √"
     FiveMinut.Text = "5 мин"
     TenMinuta.Text = "10 мин"
   End Sub
 
-  Private Sub МинToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FiveMinut.Click
+  Private Sub FiveMinut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FiveMinut.Click
     Me.Timer1.Enabled = True
     Timer1.Interval = 300000
     RefreshOff.Text = "Отключить"
     OneMinuta.Text = "1 мин"
-    ThreeSec.Text = "30 сек"
+    ThirtySec.Text = "30 сек"
     ThreeMinut.Text = "3 мин"
     FiveMinut.Text = "5 мин √"
     TenMinuta.Text = "10 мин"
@@ -664,11 +664,11 @@ Public Class Form1
   ''' Only the timer is stopped. Timer1.Interval keeps its last value for the next time the timer is
   ''' enabled.
   ''' </summary>
-  Private Sub ОтключитьToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshOff.Click
+  Private Sub RefreshOff_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshOff.Click
     Me.Timer1.Enabled = False
     RefreshOff.Text = "Отключить √"
     OneMinuta.Text = "1 мин"
-    ThreeSec.Text = "30 сек"
+    ThirtySec.Text = "30 сек"
     ThreeMinut.Text = "3 мин"
     FiveMinut.Text = "5 мин"
     TenMinuta.Text = "10 мин"
@@ -689,7 +689,7 @@ Public Class Form1
     ОтключитьToolStripMenuItem.Text = "Отключить"
   End Sub
 
-  Private Sub ОтключитьToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ОтключитьToolStripMenuItem.Click
+  Private Sub ОтключитьToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ОтключитьToolStripMenuItem.Click
     WebBrowser1.Navigate("http://vkontakte.ru/")
     ' The browser is hidden here too, with Label3 shown until the site loads.
     WebBrowser1.Hide()
@@ -700,12 +700,12 @@ Public Class Form1
 
   End Sub
 
-  Private Sub МинToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TenMinuta.Click
+  Private Sub TenMinuta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TenMinuta.Click
     Me.Timer1.Enabled = True
     Timer1.Interval = 600000
     RefreshOff.Text = "Отключить"
     OneMinuta.Text = "1 мин"
-    ThreeSec.Text = "30 сек"
+    ThirtySec.Text = "30 сек"
     ThreeMinut.Text = "3 мин"
     FiveMinut.Text = "5 мин"
     TenMinuta.Text = "10 мин √"

@@ -168,7 +168,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub RefreshIntervalsMarkOneItemAndTheTimerReloadsThePage()
         Dim form As Form1 = App.Main()
-        Dim items() As ToolStripItem = {form.ThreeSec, form.OneMinuta, form.ThreeMinut, form.FiveMinut, form.TenMinuta, form.RefreshOff}
+        Dim items() As ToolStripItem = {form.ThirtySec, form.OneMinuta, form.ThreeMinut, form.FiveMinut, form.TenMinuta, form.RefreshOff}
         Dim intervals() As Integer = {30000, 60000, 180000, 300000, 600000}
         For i As Integer = 0 To 5
             Click(items(i))
@@ -178,7 +178,7 @@ Public Class MainWindowTests
             If i < 5 Then Assert.Equal(intervals(i), App.OnUi(Function() form.Timer1.Interval))
         Next
         ' A tick reloads the page: shortened here so that it comes now.
-        Click(form.ThreeSec)
+        Click(form.ThirtySec)
         App.Settings(New Dictionary(Of String, String) From {{"groups", "77"}})
         App.OnUi(Sub() form.Timer1.Interval = 200)
         App.WaitFor(Function() form.Label5.Text = "Группы: 77")
