@@ -203,7 +203,7 @@ Public Class Form1
   Private Sub HideToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HideToolStripMenuItem.Click
     ' Minimizing before Hide means a later Show brings the form back minimized until WindowState
     ' is reset.
-    Me.WindowState() = FormWindowState.Minimized
+    Me.WindowState = FormWindowState.Minimized
     Me.Hide()
   End Sub
   Private Sub ExitToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
@@ -370,18 +370,18 @@ Public Class Form1
     Panel1.Hide()
     ' This is a synchronous request made inside Load. The form waits for the reply; without a
     ' network, or on an HTTP error, there is no update notice.
-    Dim request As HttpWebRequest = CType(WebRequest.Create _
-    ("http://evteza.ru/new_version_vkonline/index_4.9.html"), HttpWebRequest)
+    Dim request As HttpWebRequest = WebRequest.Create _
+    ("http://evteza.ru/new_version_vkonline/index_4.9.html")
     Dim response As HttpWebResponse
     Try
-      response = CType(request.GetResponse, HttpWebResponse)
+      response = request.GetResponse
     Catch ex As WebException
       Return
     End Try
     ' The reply is decoded as code page 1251, the Windows Cyrillic encoding.
     Dim sr As StreamReader = New StreamReader _
         (response.GetResponseStream, _
-        System.Text.Encoding.GetEncoding((1251)))
+        System.Text.Encoding.GetEncoding(1251))
 
     ' Запись в string весь код сайта!
     Dim html As String = sr.ReadToEnd()
@@ -397,8 +397,6 @@ Public Class Form1
         ' news(0) starts at 0 on every launch, so any non-zero first count shows the balloon once
         ' per start.
         If (Not news(i) = arr(i)) Then
-          Dim nummore As Integer
-          nummore = arr(i) - news(i)
           Select Case i
             Case 0
               With NotifyIcon1
@@ -836,8 +834,7 @@ Public Class Form1
   End Sub
 
   Private Sub ПоискЛюдейстарыйПоискToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПоискЛюдейстарыйПоискToolStripMenuItem.Click
-    Dim PoisekStr As String = "http://vkontakte.ru/search.php?act=mixed&" & 56121
-    WebBrowser1.Navigate(PoisekStr)
+    WebBrowser1.Navigate("http://vkontakte.ru/search.php?act=mixed&" & 56121)
   End Sub
 
   Private Sub МоиГостиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles МоиГостиToolStripMenuItem.Click
