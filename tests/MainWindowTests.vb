@@ -1,4 +1,4 @@
-''' <summary>The main window's jobs, through its own menus, buttons and tray, as a user uses them.</summary>
+''' <summary>What the main window does, through its own menus, buttons and tray, as a user uses them.</summary>
 <Collection("App")>
 Public Class MainWindowTests
 

@@ -43,7 +43,7 @@ Namespace Mono.WebKit
             Return MyBase.GetHashCode()
         End Function
 
-#Region "Members that Mono's WebBrowser does not call for the program's jobs"
+#Region "Members that Mono's WebBrowser does not call for what the program does"
 
         Public Property AccessibleObject As IntPtr Implements INode.AccessibleObject
         Public Property Attributes As IAttributeCollection Implements INode.Attributes
