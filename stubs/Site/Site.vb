@@ -58,14 +58,15 @@ Module Site
 
     Function Answer(ByVal url As Uri, ByVal cookie As String) As Reply
         Dim query As Specialized.NameValueCollection = Web.HttpUtility.ParseQueryString(url.Query)
+        Dim data As Dictionary(Of String, String) = Settings()
         Dim down As String = Nothing
-        Settings().TryGetValue("down", down)
+        data.TryGetValue("down", down)
         ' The hosts in "down" are answered as if no way led to them.
         Select Case If(If(down, "").Split(","c).Contains(url.Host), "", url.Host)
             Case "vkontakte.ru"
-                Return SocialSite(url, query, cookie)
+                Return SocialSite(url, query, cookie, data)
             Case "evteza.ru"
-                Return UpdateSite(url)
+                Return UpdateSite(url, data)
             Case "www.dutchbrowse.info", "dutchbrowse.info"
                 ' A web proxy: u is the base64 of "://host/path", and that page comes from here too.
                 Dim target As String = Encoding.UTF8.GetString(Convert.FromBase64String(query("u")))
@@ -86,8 +87,7 @@ Module Site
 
 #Region "vkontakte.ru"
 
-    Function SocialSite(ByVal url As Uri, ByVal query As Specialized.NameValueCollection, ByVal cookie As String) As Reply
-        Dim data As Dictionary(Of String, String) = Settings()
+    Function SocialSite(ByVal url As Uri, ByVal query As Specialized.NameValueCollection, ByVal cookie As String, ByVal data As Dictionary(Of String, String)) As Reply
         Dim session As String = Text.RegularExpressions.Regex.Match(If(cookie, ""), "remixsid=(\w+)").Groups(1).Value
         Dim known As Boolean = sessions.Contains(session)
         Dim newSession As String = Nothing
@@ -149,12 +149,12 @@ Module Site
 
 #End Region
 
-    Function UpdateSite(ByVal url As Uri) As Reply
+    Function UpdateSite(ByVal url As Uri, ByVal data As Dictionary(Of String, String)) As Reply
         Dim reply As Reply
         If url.AbsolutePath = "/new_version_vkonline/index_4.9.html" Then
             reply = New Reply("")
             reply.ContentType = "text/html; charset=windows-1251"
-            reply.Body = Encoding.GetEncoding(1251).GetBytes(Page("Обновления", "Новых версий: count=" & Settings()("new_versions")).Replace("utf-8", "windows-1251"))
+            reply.Body = Encoding.GetEncoding(1251).GetBytes(Page("Обновления", "Новых версий: count=" & data("new_versions")).Replace("utf-8", "windows-1251"))
         ElseIf url.AbsolutePath = "/statistic_soft/1/" Then
             visits += 1
             reply = New Reply(Page("Статистика", "Посещений: " & visits))
